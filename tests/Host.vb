@@ -1,0 +1,71 @@
+' Plays the program's Windows host inside the test process, as the tests need it: the two registry
+' keys that Load reads, in a registry folder of the tests' own, and the Memory and LogicalDisk
+' counters, whose values each test sets. Mono keeps both per process.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Module Host
+    Public ReadOnly RegistryFolder As String = Path.Combine(Path.GetTempPath(), "VelmeTia.Tests-" & Process.GetCurrentProcess().Id)
+    Private ReadOnly Counters As New Dictionary(Of String, PerformanceCounter)
+
+    ''' <summary>
+    ''' Sets a counter's value, creating the host's registry keys and categories on the first call.
+    ''' The BIOS key has no BIOSReleaseDate, so Load shows GetValue's default for it.
+    ''' </summary>
+    Public Sub SetCounter(ByVal category As String, ByVal counter As String, ByVal value As Long)
+        If Counters.Count = 0 Then
+            Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", RegistryFolder)
+            Dim key = Registry.LocalMachine.CreateSubKey("HARDWARE\DESCRIPTION\System\CentralProcessor\0")
+            key.SetValue("VendorIdentifier", "TestVendor")
+            key.SetValue("ProcessorNameString", "Test Processor 9000")
+            key.SetValue("Identifier", "Family 1 Model 2 Stepping 3")
+            key.SetValue("~MHz", 1234, RegistryValueKind.DWord)
+            key.Close()
+            key = Registry.LocalMachine.CreateSubKey("HARDWARE\DESCRIPTION\System\BIOS")
+            key.SetValue("SystemProductName", "Test Product")
+            key.SetValue("BIOSVendor", "Test BIOS Vendor")
+            key.SetValue("BIOSVersion", "T.1")
+            key.Close()
+            Dim memory As New CounterCreationDataCollection
+            memory.Add(New CounterCreationData("Available MBytes", "", PerformanceCounterType.NumberOfItems64))
+            PerformanceCounterCategory.Create("Memory", "", PerformanceCounterCategoryType.SingleInstance, memory)
+            Counters("Memory\Available MBytes") = New PerformanceCounter("Memory", "Available MBytes", False)
+            Dim disk As New CounterCreationDataCollection
+            For Each name In {"% Disk Write Time", "% Free Space", "Avg. Disk sec/Transfer"}
+                disk.Add(New CounterCreationData(name, "", PerformanceCounterType.NumberOfItems64))
+            Next
+            PerformanceCounterCategory.Create("LogicalDisk", "", PerformanceCounterCategoryType.MultiInstance, disk)
+            For Each name In {"% Disk Write Time", "% Free Space", "Avg. Disk sec/Transfer"}
+                Counters("LogicalDisk\" & name) = New PerformanceCounter("LogicalDisk", name, "_Total", False)
+            Next
+        End If
+        Counters(category & "\" & counter).RawValue = value
+    End Sub
+
+    ''' <summary>
+    ''' Shows the form as the program does and pumps its events until done holds or ten seconds
+    ''' pass, with a busy thread keeping total CPU above zero so that Timer2 starts.
+    ''' </summary>
+    Public Function ShowForm(ByVal done As Func(Of Dorririo_WinodwsCpuReader, Boolean)) As Dorririo_WinodwsCpuReader
+        If Counters.Count = 0 Then SetCounter("LogicalDisk", "% Free Space", 0)
+        Dim form As New Dorririo_WinodwsCpuReader
+        form.Show()
+        Pump(form, done)
+        Return form
+    End Function
+
+    Public Sub Pump(ByVal form As Dorririo_WinodwsCpuReader, ByVal done As Func(Of Dorririo_WinodwsCpuReader, Boolean))
+        Dim stopSpinning As New ManualResetEventSlim
+        Dim spinner As New Thread(Sub()
+                                      Do Until stopSpinning.IsSet
+                                      Loop
+                                  End Sub)
+        spinner.IsBackground = True
+        spinner.Start()
+        Dim deadline = DateTime.UtcNow.AddSeconds(10)
+        Do Until done(form) Or DateTime.UtcNow > deadline
+            Application.DoEvents()
+            Thread.Sleep(5)
+        Loop
+        stopSpinning.Set()
+    End Sub
+End Module
