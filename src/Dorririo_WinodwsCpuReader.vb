@@ -101,12 +101,13 @@ Public Class Dorririo_WinodwsCpuReader
     ''' <summary>
     ''' Moves a bar one unit per call toward the target. At the 25 ms Timer2 interval, a full swing
     ''' from 0 to 100 takes about 2.5 s. It only rises while the bar is below 100, the default
-    ''' ProgressBar maximum. Example: bar 40, target 43 gives 41; equal values are left unchanged.
+    ''' ProgressBar maximum, and only falls while it is above 0, the default minimum.
+    ''' Example: bar 40, target 43 gives 41; equal values are left unchanged.
     ''' </summary>
     Private Function ChangeValues(ByVal ObjectValue As Object, ByVal ObjectVariable As Integer)
         If ObjectValue < ObjectVariable And ObjectValue < 100 Then
             ObjectValue = ObjectValue + 1
-        ElseIf ObjectValue > ObjectVariable Then
+        ElseIf ObjectValue > ObjectVariable And ObjectValue > 0 Then
             ObjectValue = ObjectValue - 1
         End If
         Return ObjectValue
