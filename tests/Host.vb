@@ -30,11 +30,12 @@ Module Host
             PerformanceCounterCategory.Create("Memory", "", PerformanceCounterCategoryType.SingleInstance, memory)
             Counters("Memory\Available MBytes") = New PerformanceCounter("Memory", "Available MBytes", False)
             Dim disk As New CounterCreationDataCollection
-            For Each name In {"% Disk Write Time", "% Free Space", "Avg. Disk sec/Transfer"}
+            Dim diskCounters = {"% Disk Write Time", "% Free Space", "Avg. Disk sec/Transfer"}
+            For Each name In diskCounters
                 disk.Add(New CounterCreationData(name, "", PerformanceCounterType.NumberOfItems64))
             Next
             PerformanceCounterCategory.Create("LogicalDisk", "", PerformanceCounterCategoryType.MultiInstance, disk)
-            For Each name In {"% Disk Write Time", "% Free Space", "Avg. Disk sec/Transfer"}
+            For Each name In diskCounters
                 Counters("LogicalDisk\" & name) = New PerformanceCounter("LogicalDisk", name, "_Total", False)
             Next
         End If
