@@ -8,10 +8,10 @@ Module Host
     Private ReadOnly Counters As New Dictionary(Of String, PerformanceCounter)
 
     ''' <summary>
-    ''' Sets a counter's value, creating the host's registry keys and categories on the first call.
-    ''' The BIOS key has no BIOSReleaseDate, so Load shows GetValue's default for it.
+    ''' Creates the host's registry keys and counter categories once. The BIOS key has no
+    ''' BIOSReleaseDate, so Load shows GetValue's default for it.
     ''' </summary>
-    Public Sub SetCounter(ByVal category As String, ByVal counter As String, ByVal value As Long)
+    Public Sub PrepareHost()
         If Counters.Count = 0 Then
             Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", RegistryFolder)
             Dim key = Registry.LocalMachine.CreateSubKey("HARDWARE\DESCRIPTION\System\CentralProcessor\0")
@@ -39,6 +39,10 @@ Module Host
                 Counters("LogicalDisk\" & name) = New PerformanceCounter("LogicalDisk", name, "_Total", False)
             Next
         End If
+    End Sub
+
+    Public Sub SetCounter(ByVal category As String, ByVal counter As String, ByVal value As Long)
+        PrepareHost()
         Counters(category & "\" & counter).RawValue = value
     End Sub
 
@@ -47,7 +51,7 @@ Module Host
     ''' pass, with a busy thread keeping total CPU above zero so that Timer2 starts.
     ''' </summary>
     Public Function ShowForm(ByVal done As Func(Of Dorririo_WinodwsCpuReader, Boolean)) As Dorririo_WinodwsCpuReader
-        If Counters.Count = 0 Then SetCounter("LogicalDisk", "% Free Space", 0)
+        PrepareHost()
         Dim form As New Dorririo_WinodwsCpuReader
         form.Show()
         Pump(form, done)

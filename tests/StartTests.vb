@@ -1,7 +1,7 @@
 Public Class StartTests
     <Fact>
     Public Sub ExeStartsAndKeepsItsWindowOpen()
-        SetCounter("LogicalDisk", "% Free Space", 0)
+        PrepareHost()
         Dim start As New ProcessStartInfo("mono", """" & GetType(Dorririo_WinodwsCpuReader).Assembly.Location & """")
         start.UseShellExecute = False
         start.EnvironmentVariables("MONO_REGISTRY_PATH") = RegistryFolder
