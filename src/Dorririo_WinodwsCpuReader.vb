@@ -161,9 +161,10 @@ Public Class Dorririo_WinodwsCpuReader
         TV.Nodes.Add("Root3", "User Info")
         TV.Nodes.Add("Root3", "Computer Name : " & Environment.UserDomainName)
         TV.Nodes.Add("Root3", "User Name : " + Environment.UserName.ToString)
-        ' TickCount is milliseconds, so dividing by 3,600,000 gives hours. Mid keeps the first
-        ' five characters. Example: 5,000,000 ms gives "1.388".
-        TV.Nodes.Add("Root3", "Up Time : " + Mid(Environment.TickCount / 3600000, 1, 5) + " :Hours")
+        ' TickCount is milliseconds, read as the unsigned 32-bit count it holds so that it does not
+        ' turn negative after 24.9 days (it restarts at 0 after 49.7). Dividing by 3,600,000 gives
+        ' hours. Mid keeps the first five characters. Example: 5,000,000 ms gives "1.388".
+        TV.Nodes.Add("Root3", "Up Time : " + Mid((Environment.TickCount And &HFFFFFFFFL) / 3600000, 1, 5) + " :Hours")
         TV.Nodes.Add("Root3", "")
         regKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("HARDWARE\DESCRIPTION\System\CentralProcessor\0", False)
         TV.Nodes.Add("Root2", "Processor Info")
@@ -174,6 +175,7 @@ Public Class Dorririo_WinodwsCpuReader
         TV.Nodes.Add("Root2", " # of Processor : " & NumCpu)
         TV.Nodes.Add("Root2", "Processor MHz : " & regKey.GetValue("~MHz", Microsoft.Win32.RegistryValueKind.DWord))
         TV.Nodes.Add("Root2", "")
+        regKey.Close()
         regKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("HARDWARE\DESCRIPTION\System\BIOS", False)
         TV.Nodes.Add("Root2", "BIOS Info")
         TV.Nodes.Add("Root2", "System Product Name  : " & regKey.GetValue("SystemProductName", Microsoft.Win32.RegistryValueKind.DWord))
