@@ -1,18 +1,18 @@
 ' Plays the program's Windows host inside the test process, as the tests need it: the two registry
-' keys that Load reads, in a registry folder of the tests' own, and the Memory and LogicalDisk
-' counters, whose values each test sets. Mono keeps both per process.
+' keys that Load reads, in a registry folder of the tests' own, and the stand-in's Memory and
+' LogicalDisk counters, whose values each test sets. Mono keeps both per process.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Module Host
     Public ReadOnly RegistryFolder As String = Path.Combine(Path.GetTempPath(), "VelmeTia.Tests-" & Process.GetCurrentProcess().Id)
-    Private ReadOnly Counters As New Dictionary(Of String, PerformanceCounter)
+    Private Prepared As Boolean
 
     ''' <summary>
-    ''' Creates the host's registry keys and counter categories once. The BIOS key has no
-    ''' BIOSReleaseDate, so Load shows GetValue's default for it.
+    ''' Creates the host's registry keys and, through the stand-in, its counters once. The BIOS
+    ''' key has no BIOSReleaseDate, so Load shows GetValue's default for it.
     ''' </summary>
     Public Sub PrepareHost()
-        If Counters.Count = 0 Then
+        If Not Prepared Then
             Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", RegistryFolder)
             Dim key = Registry.LocalMachine.CreateSubKey("HARDWARE\DESCRIPTION\System\CentralProcessor\0")
             key.SetValue("VendorIdentifier", "TestVendor")
@@ -25,25 +25,16 @@ Module Host
             key.SetValue("BIOSVendor", "Test BIOS Vendor")
             key.SetValue("BIOSVersion", "T.1")
             key.Close()
-            Dim memory As New CounterCreationDataCollection
-            memory.Add(New CounterCreationData("Available MBytes", "", PerformanceCounterType.NumberOfItems64))
-            PerformanceCounterCategory.Create("Memory", "", PerformanceCounterCategoryType.SingleInstance, memory)
-            Counters("Memory\Available MBytes") = New PerformanceCounter("Memory", "Available MBytes", False)
-            Dim disk As New CounterCreationDataCollection
-            Dim diskCounters = {"% Disk Write Time", "% Free Space", "Avg. Disk sec/Transfer"}
-            For Each name In diskCounters
-                disk.Add(New CounterCreationData(name, "", PerformanceCounterType.NumberOfItems64))
-            Next
-            PerformanceCounterCategory.Create("LogicalDisk", "", PerformanceCounterCategoryType.MultiInstance, disk)
-            For Each name In diskCounters
-                Counters("LogicalDisk\" & name) = New PerformanceCounter("LogicalDisk", name, "_Total", False)
-            Next
+            CreateCounters()
+            Prepared = True
         End If
     End Sub
 
     Public Sub SetCounter(ByVal category As String, ByVal counter As String, ByVal value As Long)
         PrepareHost()
-        Counters(category & "\" & counter).RawValue = value
+        Dim instance = If(category = "LogicalDisk", "_Total", "")
+        Dim target As New PerformanceCounter(category, counter, instance, False)
+        target.RawValue = value
     End Sub
 
     ''' <summary>

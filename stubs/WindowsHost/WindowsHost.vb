@@ -2,7 +2,7 @@
 ' System Info tab reads and serves the Memory and LogicalDisk counters from /proc, then runs the
 ' program named on its command line in this same process, because Mono keeps custom counters
 ' per process.
-Module WindowsHost
+Public Module WindowsHost
     Private AvailableMBytes, DiskWriteTime, FreeSpace, DiskSecPerTransfer As PerformanceCounter
     Private LastWriteMs, LastTransferMs, LastTransfers As Long
     Private LastRefresh As DateTime
@@ -45,7 +45,10 @@ Module WindowsHost
         key.Close()
     End Sub
 
-    Private Sub CreateCounters()
+    ''' <summary>
+    ''' Creates the Memory and LogicalDisk counters; the tests' host uses it too.
+    ''' </summary>
+    Public Sub CreateCounters()
         Dim memory As New CounterCreationDataCollection
         memory.Add(New CounterCreationData("Available MBytes", "", PerformanceCounterType.NumberOfItems64))
         PerformanceCounterCategory.Create("Memory", "", PerformanceCounterCategoryType.SingleInstance, memory)
