@@ -76,7 +76,7 @@ Partial Class Dorririo_WinodwsCpuReader
         Me.Cpu2Total = New System.Windows.Forms.Label
         Me.Cpu2UsageTotalText = New System.Windows.Forms.Label
         Me.Cpu1UsageTotalText = New System.Windows.Forms.Label
-        Me.HardDriveUsageTotalText = New System.Windows.Forms.TabControl
+        Me.Tabs = New System.Windows.Forms.TabControl
         Me.PerMemoryBytesAvailable = New System.Diagnostics.PerformanceCounter()
         Me.HardDriveFreeSpace = New System.Diagnostics.PerformanceCounter()
         Me.HardDriveTransferSpeed = New System.Diagnostics.PerformanceCounter()
@@ -93,7 +93,7 @@ Partial Class Dorririo_WinodwsCpuReader
         CType(Me.SystemUpTime, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SysInfo.SuspendLayout()
         Me.ResourceTracking.SuspendLayout()
-        Me.HardDriveUsageTotalText.SuspendLayout()
+        Me.Tabs.SuspendLayout()
         CType(Me.PerMemoryBytesAvailable, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.HardDriveFreeSpace, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.HardDriveTransferSpeed, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -600,15 +600,15 @@ Partial Class Dorririo_WinodwsCpuReader
         Me.Cpu1UsageTotalText.Text = "Cpu 1 :"
         Me.Cpu1UsageTotalText.Visible = False
         '
-        'HardDriveUsageTotalText
+        'Tabs
         '
-        Me.HardDriveUsageTotalText.Controls.Add(Me.ResourceTracking)
-        Me.HardDriveUsageTotalText.Controls.Add(Me.SysInfo)
-        Me.HardDriveUsageTotalText.Location = New System.Drawing.Point(0, 0)
-        Me.HardDriveUsageTotalText.Name = "HardDriveUsageTotalText"
-        Me.HardDriveUsageTotalText.SelectedIndex = 0
-        Me.HardDriveUsageTotalText.Size = New System.Drawing.Size(373, 238)
-        Me.HardDriveUsageTotalText.TabIndex = 18
+        Me.Tabs.Controls.Add(Me.ResourceTracking)
+        Me.Tabs.Controls.Add(Me.SysInfo)
+        Me.Tabs.Location = New System.Drawing.Point(0, 0)
+        Me.Tabs.Name = "Tabs"
+        Me.Tabs.SelectedIndex = 0
+        Me.Tabs.Size = New System.Drawing.Size(373, 238)
+        Me.Tabs.TabIndex = 18
         '
         'PerMemoryBytesAvailable
         '
@@ -656,7 +656,7 @@ Partial Class Dorririo_WinodwsCpuReader
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(372, 239)
-        Me.Controls.Add(Me.HardDriveUsageTotalText)
+        Me.Controls.Add(Me.Tabs)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -673,7 +673,7 @@ Partial Class Dorririo_WinodwsCpuReader
         Me.SysInfo.ResumeLayout(False)
         Me.ResourceTracking.ResumeLayout(False)
         Me.ResourceTracking.PerformLayout()
-        Me.HardDriveUsageTotalText.ResumeLayout(False)
+        Me.Tabs.ResumeLayout(False)
         CType(Me.PerMemoryBytesAvailable, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.HardDriveFreeSpace, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.HardDriveTransferSpeed, System.ComponentModel.ISupportInitialize).EndInit()
@@ -695,7 +695,7 @@ Partial Class Dorririo_WinodwsCpuReader
     Friend WithEvents SystemUpTime As System.Diagnostics.PerformanceCounter
     Friend WithEvents SysInfo As System.Windows.Forms.TabPage
     Friend WithEvents ResourceTracking As System.Windows.Forms.TabPage
-    Friend WithEvents HardDriveUsageTotalText As System.Windows.Forms.TabControl
+    Friend WithEvents Tabs As System.Windows.Forms.TabControl
     Friend WithEvents PerMemoryBytesAvailable As System.Diagnostics.PerformanceCounter
     Friend WithEvents TV As System.Windows.Forms.TreeView
     Friend WithEvents CpuUsageTotalText As System.Windows.Forms.Label
