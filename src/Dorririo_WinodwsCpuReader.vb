@@ -40,7 +40,7 @@ Public Class Dorririo_WinodwsCpuReader
             Cpu8 = PerCpu8Total.NextValue
         End If
         TotalMemAvailable = PerMemoryBytesAvailable.NextValue
-        TotalMem = ChangeNumber(My.Computer.Info.TotalPhysicalMemory)
+        TotalMem = BytesToMegabytes(My.Computer.Info.TotalPhysicalMemory)
         ' Percent of memory in use. Example: TotalMem 8000 and 2000 available gives 75.
         Mem = ((TotalMem - TotalMemAvailable) / TotalMem) * 100
         HD = HardDriveTotal.NextValue
@@ -56,9 +56,9 @@ Public Class Dorririo_WinodwsCpuReader
     ''' <summary>
     ''' Divides by 1000 twice, so bytes become decimal millions. Example: 8,000,000,000 gives 8000.
     ''' </summary>
-    Private Function ChangeNumber(ByVal a As Long)
-        a = (a / 1000) / 1000
-        Return a
+    Private Function BytesToMegabytes(ByVal Amount As Long)
+        Amount = (Amount / 1000) / 1000
+        Return Amount
     End Function
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         CpuTotalUsageProgressBar.Value = ChangeValues(CpuTotalUsageProgressBar.Value, Cpu)
@@ -104,13 +104,13 @@ Public Class Dorririo_WinodwsCpuReader
     ''' ProgressBar maximum, and only falls while it is above 0, the default minimum.
     ''' Example: bar 40, target 43 gives 41; equal values are left unchanged.
     ''' </summary>
-    Private Function ChangeValues(ByVal ObjectValue As Object, ByVal ObjectVariable As Integer)
-        If ObjectValue < ObjectVariable And ObjectValue < 100 Then
-            ObjectValue = ObjectValue + 1
-        ElseIf ObjectValue > ObjectVariable And ObjectValue > 0 Then
-            ObjectValue = ObjectValue - 1
+    Private Function ChangeValues(ByVal BarValue As Object, ByVal Target As Integer)
+        If BarValue < Target And BarValue < 100 Then
+            BarValue = BarValue + 1
+        ElseIf BarValue > Target And BarValue > 0 Then
+            BarValue = BarValue - 1
         End If
-        Return ObjectValue
+        Return BarValue
     End Function
     Private Sub Dorririo_WinodwsCpuReader_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' NumCpu must be set before Timer starts, because both tick handlers branch on it.
