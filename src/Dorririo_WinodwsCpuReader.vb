@@ -154,13 +154,13 @@ Public Class Dorririo_WinodwsCpuReader
         TV.Nodes.Add("Root", "Operating System Info")
         TV.Nodes.Add("Root", "Os Version : " + My.Computer.Info.OSFullName)
         TV.Nodes.Add("Root", "Os Version # : " + Environment.OSVersion.ToString)
-        TV.Nodes.Add("Root", "System Dir : " + Environment.SystemDirectory.ToString)
-        TV.Nodes.Add("Root", "Machine Name : " + Environment.MachineName.ToString)
+        TV.Nodes.Add("Root", "System Dir : " + Environment.SystemDirectory)
+        TV.Nodes.Add("Root", "Machine Name : " + Environment.MachineName)
         TV.Nodes.Add("Root", "Local Drives : " + LocalDrives)
         TV.Nodes.Add("Root", "")
         TV.Nodes.Add("Root3", "User Info")
         TV.Nodes.Add("Root3", "Computer Name : " & Environment.UserDomainName)
-        TV.Nodes.Add("Root3", "User Name : " + Environment.UserName.ToString)
+        TV.Nodes.Add("Root3", "User Name : " + Environment.UserName)
         ' TickCount is milliseconds, read as the unsigned 32-bit count it holds so that it does not
         ' turn negative after 24.9 days (it restarts at 0 after 49.7). Dividing by 3,600,000 gives
         ' hours. Mid keeps the first five characters. Example: 5,000,000 ms gives "1.388".
